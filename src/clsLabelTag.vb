@@ -37,10 +37,13 @@ Public Class clsLabelTag
             Dim strNames() As String = {"JAN", "NM", "HINBAN", "COLOR", "TEIKA", "CM1", "TOKUBAIKA", "CM2"}
             Dim strValues() As String = {udtItem.lngJAN.ToString("0000000000000"), udtItem.strNM, udtItem.strHINBAN, udtItem.strCOLOR_NM,
                 udtItem.decTEIKA.ToString("#,##0"), udtItem.strCM1, udtItem.strMAKER_NM, udtItem.strCM2}
+            ' Blank values, such as the sale price of an item without one, are not handed over.
             For i As Integer = 0 To strNames.Length - 1
-                intRet = mobjMLme.SetField(strNames(i), strValues(i))
-                If intRet <> 0 Then
-                    Return intRet
+                If "" & strValues(i) <> "" Then
+                    intRet = mobjMLme.SetField(strNames(i), strValues(i))
+                    If intRet <> 0 Then
+                        Return intRet
+                    End If
                 End If
             Next
             mobjMLme.Copies = udtItem.intMAISUU
