@@ -682,16 +682,16 @@ Public Class frmH0562QF
             If Not (intRet = 0) Or blnTestPrint Then
                 Exit For
             End If
-            If mblnFlgCancel Then
-                Exit For
-            End If
             With ProgressBar1
                 .Value = intRow + 1
                 .Refresh()
             End With
             ' Lets the F3 handler run and set mblnFlgCancel, which is checked after each label is
-            ' sent.
+            ' sent, before the next row is read: F3 also empties the grid.
             My.Application.DoEvents()
+            If mblnFlgCancel Then
+                Exit For
+            End If
         Next
         ' Reached after cancel, an output error or the last row alike, so the opened port is
         ' closed again.

@@ -32,6 +32,7 @@ Friend Module Harness
             mthdUi.SetApartmentState(Threading.ApartmentState.STA)
             mthdUi.Start()
         End If
+        ' Whatever the body leaves open is closed, and its answers dropped, after it.
         Dim exErr As Exception = Nothing
         Dim evtDone As New Threading.ManualResetEventSlim
         mqueWork.Add(Sub()
@@ -39,6 +40,15 @@ Friend Module Harness
                              act()
                          Catch ex As Exception
                              exErr = ex
+                         Finally
+                             For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                 frm.Close()
+                                 frm.Dispose()
+                             Next
+                             If mtmrAnswer IsNot Nothing Then mtmrAnswer.Dispose()
+                             Messages.Clear()
+                             Answers.Clear()
+                             Dialogs.Clear()
                          End Try
                          evtDone.Set()
                      End Sub)
@@ -89,10 +99,6 @@ Friend Module Harness
     Friend Sub Close(ByVal frm As frmH0562QF)
         If Not frm.IsDisposed Then frm.Close()
         frm.Dispose()
-        mtmrAnswer.Dispose()
-        Messages.Clear()
-        Answers.Clear()
-        Dialogs.Clear()
     End Sub
 
     ''' <summary>

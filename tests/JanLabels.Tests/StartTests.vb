@@ -9,7 +9,6 @@ Public Class StartTests
             Assert.Equal({"A4タグ 3列 (小)", "A4タグ 3列 (大)", "A4タグ 2列"}, frm.cboData.Items.Cast(Of String)())
             Assert.True(frm.btn07.Visible)
             Assert.Empty(Messages)
-            Close(frm)
         End Sub)
     End Sub
 
@@ -25,7 +24,6 @@ Public Class StartTests
             Assert.Equal("佐藤 花子", frm.CntHP.mcntHP_NAME(9))
             Press(frm, Keys.F1)
             Assert.Contains("<Xml担当者>2</Xml担当者>", File.ReadAllText(Path.Combine(Dir, "Ini", "初期設定.xml")))
-            Close(frm)
         End Sub)
     End Sub
 
@@ -42,7 +40,6 @@ Public Class StartTests
             frm = Open(Sub() SetIni("H0562QF_商品ラベル印刷.xml", "XmlCut_Jan", "11"))
             Assert.Equal({False, False}, {frm.chkOutCut.Checked, frm.chkOutCut.Enabled})
             Assert.Equal({True, True}, {frm.chkCut.Checked, frm.chkCut.Enabled})
-            Close(frm)
         End Sub)
     End Sub
 
