@@ -53,25 +53,10 @@ Public Class frmMs_Get
         subList()
     End Sub
 
-    Private Sub dgvList_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles dgvList.KeyDown
-        If e.KeyCode = Keys.Return Then
-            e.Handled = True
-            SelectButton_Click(sender, e)
-        End If
-    End Sub
-
-    Private Sub SelectButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectButton.Click, dgvList.DoubleClick
-        If dgvList.CurrentRow Is Nothing Then
-            Exit Sub
-        End If
-        mlngOutCD = CLng(dgvList.CurrentRow.Cells(0).Value)
-        mstrOutNM = dgvList.CurrentRow.Cells(1).Value.ToString()
+    Protected Overrides Sub subSelect(ByVal row As DataGridViewRow)
+        mlngOutCD = CLng(row.Cells(0).Value)
+        mstrOutNM = row.Cells(1).Value.ToString()
         mblnOutFlag = True
-        Me.Close()
-    End Sub
-
-    Private Sub CloseButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButton.Click
-        Me.Close()
     End Sub
 
 End Class

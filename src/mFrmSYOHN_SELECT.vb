@@ -38,25 +38,10 @@ Namespace frmSYOHN_SELECT
             Me.ActiveControl = dgvList
         End Sub
 
-        Private Sub dgvList_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles dgvList.KeyDown
-            If e.KeyCode = Keys.Return Then
-                e.Handled = True
-                SelectButton_Click(sender, e)
-            End If
-        End Sub
-
-        Private Sub SelectButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectButton.Click, dgvList.DoubleClick
-            If dgvList.CurrentRow Is Nothing Then
-                Exit Sub
-            End If
+        Protected Overrides Sub subSelect(ByVal row As DataGridViewRow)
             ReDim mudtOutSYOHN(0)
-            mudtOutSYOHN(0).lngCD = CLng(dgvList.CurrentRow.Cells(0).Value)
+            mudtOutSYOHN(0).lngCD = CLng(row.Cells(0).Value)
             mblnOutFlag = True
-            Me.Close()
-        End Sub
-
-        Private Sub CloseButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButton.Click
-            Me.Close()
         End Sub
 
     End Class
