@@ -1,7 +1,7 @@
 Public Class GridTests
 
     <Fact>
-    Public Sub StoreCodeShowsItsNameAndUnknownClearsIt()
+    Public Sub StoreCodeOrPickerShowsItsNameAndUnknownClearsIt()
         OnUi(Sub()
             Dim frm As frmH0562QF = Open()
             For Each strCase As String() In {New String() {"2", "駅前店"}, New String() {"9", ""}}
@@ -11,6 +11,38 @@ Public Class GridTests
                 Pump(Nothing, 200)
                 Assert.Equal(strCase(1), frm.lblTenpoNM.Text)
             Next
+            Dim lngListed As Long() = Nothing
+            Dialogs.Enqueue(Sub(f)
+                                lngListed = Listed(CType(f, frmMs_Get))
+                                Choose(CType(f, frmMs_Get), 2)
+                            End Sub)
+            frm.txtTenpo.Text = "1"
+            Press(frm.txtTenpo, Keys.Home)
+            Assert.Equal({1L, 2L}, lngListed)
+            Assert.Equal({"2", "駅前店"}, {frm.txtTenpo.Text, frm.lblTenpoNM.Text})
+        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ProductPickerListsMatchingUndeletedAndFillsRow()
+        OnUi(Sub()
+            Dim lngListed As Long() = Nothing
+            Dialogs.Enqueue(Sub(f)
+                                Dim frmPick As frmSYOHN_SELECT.mFrmSYOHN_SELECT = CType(f, frmSYOHN_SELECT.mFrmSYOHN_SELECT)
+                                frmPick.txtNM.Text = "ボールペン"
+                                frmPick.SearchButton.PerformClick()
+                                lngListed = Listed(frmPick)
+                                Choose(frmPick, 4901234567894)
+                            End Sub)
+            Dim frm As frmH0562QF = Open()
+            Press(frm.txtTenpo, Keys.Return)
+            frm.mrsMEISAI.CurrentCellPosition = New GrapeCity.Win.MultiRow.CellPosition(0, "JAN")
+            frm.mrsMEISAI.BeginEdit(True)
+            Press(frm.mrsMEISAI.EditingControl, Keys.Home)
+            Assert.Equal({4901234567894L}, lngListed)
+            Assert.Equal(2, frm.mrsMEISAI.RowCount)
+            Assert.Equal({"ボールペン 黒", "BP-100", "ブラック", "150"},
+                         {"JAN_NM", "HINBAN", "COLOR", "TEIKA"}.Select(Function(s) frm.mrsMEISAI(0, s).Value.ToString()))
         End Sub)
     End Sub
 
@@ -61,6 +93,10 @@ Public Class GridTests
             Assert.Equal(2, Messages.Count)
         End Sub)
     End Sub
+
+    Private Function Listed(ByVal frm As frmSelectList) As Long()
+        Return frm.dgvList.Rows.Cast(Of DataGridViewRow)().Select(Function(row) CLng(row.Cells(0).Value)).ToArray()
+    End Function
 
     ''' <summary>
     ''' The handheld's fixed-width lines: 17 characters, the JAN, the count.

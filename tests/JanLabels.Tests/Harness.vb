@@ -72,7 +72,8 @@ Friend Module Harness
                 "INSERT INTO m_tenpo VALUES (1, 1, '本店'), (1, 2, '駅前店');" &
                 "INSERT INTO m_tanto VALUES (1, 1, '山田 太郎', 0, 0), (1, 2, '佐藤 花子', 1, 1234);" &
                 "INSERT INTO m_syohn VALUES (1, 1, 4901234567894, 'ボールペン 黒', 'BP-100', 'ブラック', 150, '', 0)," &
-                "(1, 1, 4912345678904, 'ノート A5', 'NT-A5', 'ホワイト', 300, 'OPEN', 0);" &
+                "(1, 1, 4912345678904, 'ノート A5', 'NT-A5', 'ホワイト', 300, 'OPEN', 0)," &
+                "(1, 1, 4901234567917, 'ボールペン 赤', 'BP-101', 'レッド', 150, '', 20261201);" &
                 "INSERT INTO t_syohn_h VALUES (1, 1, 4901234567894, 10)")
             mblnPrepared = True
         End If
@@ -146,6 +147,16 @@ Friend Module Harness
         frm.mrsMEISAI.EditingControl.Text = strText
         SelectionActions.MoveToNextCell.Execute(frm.mrsMEISAI)
         Pump(Nothing, 200)
+    End Sub
+
+    ''' <summary>
+    ''' Chooses the row of lngCD in a picker's list with its 選択 button.
+    ''' </summary>
+    Friend Sub Choose(ByVal frm As frmSelectList, ByVal lngCD As Long)
+        For Each row As DataGridViewRow In frm.dgvList.Rows
+            If CLng(row.Cells(0).Value) = lngCD Then frm.dgvList.CurrentCell = row.Cells(0)
+        Next
+        frm.SelectButton.PerformClick()
     End Sub
 
     Private Sub mtmrAnswer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles mtmrAnswer.Tick

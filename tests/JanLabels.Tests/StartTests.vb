@@ -55,13 +55,6 @@ Public Class StartTests
         End Sub)
     End Sub
 
-    Private Sub Choose(ByVal frm As frmMs_Get, ByVal lngCD As Long)
-        For Each row As DataGridViewRow In frm.dgvList.Rows
-            If CLng(row.Cells(0).Value) = lngCD Then frm.dgvList.CurrentCell = row.Cells(0)
-        Next
-        frm.SelectButton.PerformClick()
-    End Sub
-
     Private Sub Password(ByVal frm As frmPassWord, ByVal strPassWord As String)
         frm.txtPassWord.Text = strPassWord
         frm.OKButton.PerformClick()
