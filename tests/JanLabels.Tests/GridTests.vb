@@ -36,9 +36,7 @@ Public Class GridTests
                             End Sub)
             Dim frm As frmH0562QF = Open()
             Press(frm.txtTenpo, Keys.Return)
-            frm.mrsMEISAI.CurrentCellPosition = New GrapeCity.Win.MultiRow.CellPosition(0, "JAN")
-            frm.mrsMEISAI.BeginEdit(True)
-            Press(frm.mrsMEISAI.EditingControl, Keys.Home)
+            Press(frm.mrsMEISAI, Keys.Home)
             Assert.Equal({4901234567894L}, lngListed)
             Assert.Equal(2, frm.mrsMEISAI.RowCount)
             Assert.Equal({"ボールペン 黒", "BP-100", "ブラック", "150"},
