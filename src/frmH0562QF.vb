@@ -673,12 +673,17 @@ Public Class frmH0562QF
             intRet = objSATO.SetItemData(udtItem)
             If intRet = 0 Then
                 intRet = MLmeControl1.Output()
+                If intRet <> 0 Then
+                    strMsg = "ラベルの印刷に失敗しました。 ｴﾗｰｺｰﾄﾞ = " & intRet.ToString()
+                    MessageBox.Show(strMsg, "確認", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                End If
             Else
                 strMsg = "レイアウトの作成に失敗しました。 ｴﾗｰｺｰﾄﾞ = " & intRet.ToString()
                 MessageBox.Show(strMsg, "確認", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit For
             End If
-            ' Any nonzero result from Output ends the run, and the rows after it are not printed.
+            ' Any nonzero result from Output ends the run after its message, and the rows after it
+            ' are not printed.
             If Not (intRet = 0) Or blnTestPrint Then
                 Exit For
             End If
@@ -1195,7 +1200,7 @@ Public Class frmH0562QF
                     strText = ctl.Text
                     intPos = strText.IndexOf("."c)
                     If intPos >= 0 Then
-                        strText = strText.Substring(0, strText.Length - intPos)
+                        strText = strText.Substring(0, intPos)
                     End If
                     ' Thousands separators are removed so only digits are counted against the
                     ' width of Maximum.

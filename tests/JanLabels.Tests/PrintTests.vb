@@ -26,6 +26,7 @@ Public Class PrintTests
             File.WriteAllLines(Path.Combine(Dir, "Label", "JANLABEL.mllay"), {"JAN", "NM", "HINBAN", "COLOR", "TEIKA"})
             Press(frm, Keys.F12)
             Assert.Equal(2, Printed().Length)
+            Assert.Equal({"ラベルの印刷に失敗しました。 ｴﾗｰｺｰﾄﾞ = 4", "印刷処理を終了しました。"}, Messages)
             File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Label", "JANLABEL.mllay"), Path.Combine(Dir, "Label", "JANLABEL.mllay"), True)
             File.Delete(Directory.GetFiles(Path.Combine(Dir, "Label"), "*.txt").Single())
             frm.BeginInvoke(New Action(Sub() Press(frm, Keys.F3)))
