@@ -410,7 +410,7 @@ Public Class JanLabelReport2
     ''' This runs before FetchData. It registers the fields that FetchData fills and the controls
     ''' bind by DataField. It also restarts the item index so every run prints from the first item.
     ''' </summary>
-    Private Sub rpt3_DataInitialize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DataInitialize
+    Private Sub JanLabelReport2_DataInitialize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DataInitialize
 
         Dim sng補正値_Y As Single       ''Y座標印字補正値        '[%aa]
         Dim sng補正値_X As Single       ''X座標印字補正値        '[%aa]
@@ -449,7 +449,7 @@ Public Class JanLabelReport2
     End Sub
 
 
-    Private Sub rpt3_FetchData(ByVal sender As Object, ByVal eArgs As GrapeCity.ActiveReports.SectionReport.FetchEventArgs) Handles Me.FetchData
+    Private Sub JanLabelReport2_FetchData(ByVal sender As Object, ByVal eArgs As GrapeCity.ActiveReports.SectionReport.FetchEventArgs) Handles Me.FetchData
 
         Dim typItem As clsLabelTag.typeSATO.Item    ''ラベル情報レイアウト
 
