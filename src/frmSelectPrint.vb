@@ -51,7 +51,7 @@ Public Class frmSelectPrint
             Case Keys.F3   '閉じる
                 ' A function key acts only when its button could be clicked.
                 If CloseButton.Visible = True And CloseButton.Enabled = True Then
-                    Call btn03_Click(sender, e)
+                    Call CloseButton_Click(sender, e)
                 End If
 
             Case Keys.F4
@@ -59,7 +59,7 @@ Public Class frmSelectPrint
 
             Case Keys.F5   '保存
                 If SaveButton.Visible = True And SaveButton.Enabled = True Then
-                    Call btn05_Click(sender, e)
+                    Call SaveButton_Click(sender, e)
                 End If
 
             Case Keys.F6
@@ -80,7 +80,7 @@ Public Class frmSelectPrint
     'メソッド名：閉じるボタン押下
     '処 理 内 容：閉じるボタン押下時処理
     '******************************************************************************
-    Private Sub btn03_Click(sender As Object, e As EventArgs) Handles CloseButton.Click
+    Private Sub CloseButton_Click(sender As Object, e As EventArgs) Handles CloseButton.Click
 
         ' Closing a modal dialog without setting DialogResult leaves it as Cancel, so this never
         ' counts as a save.
@@ -92,7 +92,7 @@ Public Class frmSelectPrint
     'メソッド名：保存ボタン押下
     '処 理 内 容：保存ボタン押下時処理
     '******************************************************************************
-    Private Sub btn05_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
+    Private Sub SaveButton_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
 
         ' Yes, not OK, is the result that marks a save. Nothing is stored here: the offsets stay
         ' in the public txt_X and txt_Y.

@@ -67,10 +67,10 @@ Public Class mfrmrptprint
         Select Case e.KeyCode
 
             Case Keys.F3   '閉じる
-                Call btn03_Click(sender, e)
+                Call CloseButton_Click(sender, e)
 
             Case Keys.F5   '印刷
-                Call btn05_Click(sender, e)
+                Call PrintButton_Click(sender, e)
 
         End Select
 
@@ -79,7 +79,7 @@ Public Class mfrmrptprint
     '******************************************************************************
     'メソッド名：閉じるボタン押下
     '******************************************************************************
-    Private Sub btn03_Click(sender As Object, e As EventArgs) Handles CloseButton.Click
+    Private Sub CloseButton_Click(sender As Object, e As EventArgs) Handles CloseButton.Click
 
         Me.Close()
 
@@ -89,7 +89,7 @@ Public Class mfrmrptprint
     'メソッド名：印刷ボタン押下
     '処 理 内 容：プリンターを選んで全ページを印刷する
     '******************************************************************************
-    Private Sub btn05_Click(sender As Object, e As EventArgs) Handles PrintButton.Click
+    Private Sub PrintButton_Click(sender As Object, e As EventArgs) Handles PrintButton.Click
 
         If PrintDialog1.ShowDialog() = DialogResult.OK Then
             PrintDocument1.Print()
