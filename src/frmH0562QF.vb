@@ -620,7 +620,7 @@ Public Class frmH0562QF
             Else
                 .OutCut = MLMECONTROLLib.OutCuts.ocOff
             End If
-            .MultiCut = CInt(IIf(chkCut.Checked, 1, 0))
+            .MultiCut = If(chkCut.Checked, 1, 0)
             .Offset = "S,S"
         End With
         objSATO = New clsLabelTag.typeSATO(MLmeControl1)
@@ -684,7 +684,7 @@ Public Class frmH0562QF
             End If
             ' Any nonzero result from Output ends the run after its message, and the rows after it
             ' are not printed.
-            If Not (intRet = 0) Or blnTestPrint Then
+            If intRet <> 0 Or blnTestPrint Then
                 Exit For
             End If
             With ProgressBar1
@@ -1108,7 +1108,6 @@ Public Class frmH0562QF
     End Sub
 
     Private Sub SetPrinterDrivers(ByVal strFindPrinter As String, ByVal cbo As ComboBox)
-        Dim ps As New System.Drawing.Printing.PrinterSettings
         For Each strPrinter As String In System.Drawing.Printing.PrinterSettings.InstalledPrinters
             ' Matches printer names containing "SATO", case-sensitive; the first match is
             ' preselected.
